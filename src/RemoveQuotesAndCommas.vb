@@ -1,0 +1,42 @@
+Public Class RemoveQuotesAndCommas
+    Public LineToParse As String
+    Public Property NewLine() As String
+        Get
+            Return LineToParse
+        End Get
+        Set(ByVal Value As String)
+            LineToParse = Value
+        End Set
+    End Property
+
+    Public Function ParseThisLine(ByVal myLineToParse As String) As String
+        Dim BeginningOfStringFound As Integer
+        Dim EndOfStringFound As Integer
+        Dim Front As String
+        Dim Back As String
+        Dim MidPart As String
+
+
+        Dim strReturned As String
+
+        BeginningOfStringFound = InStr(myLineToParse, Chr(34))
+        If BeginningOfStringFound > 0 Then
+            Front = Mid(myLineToParse, BeginningOfStringFound + 1)
+            MidPart = Left(myLineToParse, BeginningOfStringFound - 1)
+            EndOfStringFound = InStr(Front, Chr(34))
+            Back = Mid(Front, EndOfStringFound + 1)
+            Front = Left(Front, EndOfStringFound - 1)
+            Front = Replace(Front, Chr(44), " ")
+            strReturned = MidPart & Front & Back
+
+        Else
+            strReturned = myLineToParse
+        End If
+
+        Stop
+        Return strReturned
+
+    End Function
+
+
+End Class

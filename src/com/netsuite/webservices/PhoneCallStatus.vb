@@ -1,0 +1,25 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+Namespace com.netsuite.webservices
+
+    ''' <summary>
+    ''' _completed is 0, so a status that is never set reads as completed rather than scheduled.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0")> _
+    <System.SerializableAttribute()> _
+    <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:types.scheduling_2025_2.activities.webservices.netsuite.com")> _
+    Public Enum PhoneCallStatus
+
+        '''<remarks/>
+        _completed
+
+        '''<remarks/>
+        _scheduled
+    End Enum
+
+End Namespace

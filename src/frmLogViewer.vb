@@ -1,0 +1,65 @@
+Public Class frmLogViewer
+    Dim myPath As String = System.AppDomain.CurrentDomain.BaseDirectory
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        GetLogFile()
+    End Sub
+
+    Sub GetLogFile()
+        Dim CSV_File As String
+        Dim FN As Object = FreeFile()
+        Dim DataRow As String
+        Dim Selection As String
+        Try
+            ' With nothing chosen, as when the form first loads, SelectedItem is Nothing and
+            ' ToString throws, so the Catch shows the sales order log.
+            Selection = ComboBox1.SelectedItem.ToString
+
+        Catch
+            Selection = "Sales Order Exceptions"
+        End Try
+        If Selection = "" Then Selection = "Customer Exceptions"
+        Select Case Selection
+            Case "Customer Exceptions"
+                CSV_File = "Customer_exceptions_Detail.txt"
+            Case "Customer Detail Exceptions"
+                CSV_File = "CustomerExceptions.txt"
+            Case "Sales Order Exceptions"
+                CSV_File = "exeptions.txt"
+            Case "Sales Order Detail Exceptions"
+                CSV_File = "exeption_Detail.txt"
+            Case Else
+                CSV_File = "exeptions.txt"
+        End Select
+
+        TextBox1.Text = ""
+
+        ' Dir returns an empty string when the file is missing, which leads to the no data notice.
+        If Dir(myPath & CSV_File) > "" Then
+            FileOpen(FN, myPath & CSV_File, OpenMode.Input)
+            ' The first line is read before the loop so the text does not begin with a blank line.
+            DataRow = LineInput(FN)
+            TextBox1.Text = DataRow
+            Do While Not EOF(FN)
+                DataRow = LineInput(FN)
+                TextBox1.Text = TextBox1.Text + vbNewLine + DataRow
+            Loop
+            FileClose(FN)
+        Else
+            TextBox1.Text = "No Data for " + Selection
+        End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        GetLogFile()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked = True Then
+            TextBox1.WordWrap = True
+        Else
+            TextBox1.WordWrap = False
+        End If
+    End Sub
+
+
+End Class
