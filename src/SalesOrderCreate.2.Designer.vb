@@ -43,27 +43,27 @@ Partial Class SalesOrderCreate
     Friend WithEvents btnSub855 As System.Windows.Forms.Button
     Friend WithEvents btnCancel855 As System.Windows.Forms.Button
     Friend WithEvents btnCredit810 As System.Windows.Forms.Button
-    Friend WithEvents grpCYTEREX As System.Windows.Forms.GroupBox
+    Friend WithEvents grpDSSI As System.Windows.Forms.GroupBox
     Friend WithEvents grpProcurement As System.Windows.Forms.GroupBox
     Friend WithEvents btnProcurement850 As System.Windows.Forms.Button
     Friend WithEvents btnProcurement810 As System.Windows.Forms.Button
     Friend WithEvents btnProcurementCredit810s As System.Windows.Forms.Button
-    Friend WithEvents grpRALTALIN As System.Windows.Forms.GroupBox
-    Friend WithEvents btnRALTALINCredit810 As System.Windows.Forms.Button
-    Friend WithEvents btnRALTALIN810 As System.Windows.Forms.Button
-    Friend WithEvents btnRALTALIN850 As System.Windows.Forms.Button
-    Friend WithEvents grpRenrolin As System.Windows.Forms.GroupBox
-    Friend WithEvents btnRenrolin810 As System.Windows.Forms.Button
-    Friend WithEvents btnRenrolin856 As System.Windows.Forms.Button
-    Friend WithEvents btnRenrolin850 As System.Windows.Forms.Button
+    Friend WithEvents grpDSMI As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDSMICredit810 As System.Windows.Forms.Button
+    Friend WithEvents btnDSMI810 As System.Windows.Forms.Button
+    Friend WithEvents btnDSMI850 As System.Windows.Forms.Button
+    Friend WithEvents grpOrvis As System.Windows.Forms.GroupBox
+    Friend WithEvents btnOrvis810 As System.Windows.Forms.Button
+    Friend WithEvents btnOrvis856 As System.Windows.Forms.Button
+    Friend WithEvents btnOrvis850 As System.Windows.Forms.Button
     Friend WithEvents btn846 As System.Windows.Forms.Button
-    Friend WithEvents btnRenrolinQuantityUpdate As System.Windows.Forms.Button
-    Friend WithEvents grpLanviNia As System.Windows.Forms.GroupBox
-    Friend WithEvents btnGetLanviNiaOrders As System.Windows.Forms.Button
+    Friend WithEvents btnOrvisQuantityUpdate As System.Windows.Forms.Button
+    Friend WithEvents grpLogicBlock As System.Windows.Forms.GroupBox
+    Friend WithEvents btnGetLogicBlockOrders As System.Windows.Forms.Button
     Friend WithEvents btnShipConfirm As Button
-    Friend WithEvents grpValrinor As GroupBox
-    Friend WithEvents btnValrinorOpenFeed As Button
-    Friend WithEvents btnValrinorProcessFeed As Button
+    Friend WithEvents grpGiza As GroupBox
+    Friend WithEvents btnGizaOpenFeed As Button
+    Friend WithEvents btnGizaProcessFeed As Button
     Friend WithEvents txtTokenSecret As TextBox
     Friend WithEvents txtConsumerSecret As TextBox
     Friend WithEvents txtTokenID As TextBox

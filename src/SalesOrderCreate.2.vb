@@ -313,13 +313,14 @@ Partial Public Class SalesOrderCreate
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
 
         InitNetSuite_TBA()
+        If chkSavePwd.Checked Then SaveThisPassword()
 
         GroupBox1.Visible = False
 
         MyAccount = txtAccount.Text
 
         FileToolStripMenuItem.Enabled = True
-        CreateMelvodorPOFileToolStripMenuItem.Enabled = True
+        CreateSpicersPOFileToolStripMenuItem.Enabled = True
 
         UserHasLoggedIn = True
 
@@ -641,6 +642,7 @@ Partial Public Class SalesOrderCreate
         deleteRecord.internalId = mySearchId
         deleteRecord.type = com.netsuite.webservices.RecordType.salesOrder
         deleteRecord.typeSpecified = True
+        myLookup = n_Service.delete(deleteRecord, Nothing)
 
         If myLookup.status.isSuccess Then
             reasonCode = "Success"

@@ -103,6 +103,7 @@ Partial Public Class SalesOrderCreate
 
     Private Sub AutomationSchedulerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutomationSchedulerToolStripMenuItem.Click
         grpSetTimes.Visible = True
+        LoadTimerFile()
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click

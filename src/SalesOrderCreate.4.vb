@@ -413,4 +413,105 @@ Partial Public Class SalesOrderCreate
 
     End Sub
 
+    ''' <summary>
+    ''' Finds each item of the purchase order in NetSuite by its item number, and creates the ones
+    ''' not found with the properties file's class, GL accounts, department and tax code. The
+    ''' internal id is kept in the item's ItemId. False, with the reason logged, when an item can
+    ''' be neither found nor created.
+    ''' </summary>
+    Private Function FindCreateGizaItems() As Boolean
+        Dim mySearch As com.netsuite.webservices.ItemSearch
+        Dim myResponse As Object
+        Dim newItem As com.netsuite.webservices.InventoryItem
+        Dim i As Integer
+
+        LoginToNetSuite()
+
+        For i = 0 To UBound(eItemList)
+            If eItemList(i) Is Nothing Then Exit For
+
+            mySearch = New com.netsuite.webservices.ItemSearch
+            mySearch.basic = New com.netsuite.webservices.ItemSearchBasic
+            mySearch.basic.itemId = New com.netsuite.webservices.SearchStringField
+            mySearch.basic.itemId.searchValue = eItemList(i).OrderItemId
+            mySearch.basic.itemId.[operator] = com.netsuite.webservices.SearchStringFieldOperator.[is]
+            mySearch.basic.itemId.operatorSpecified = True
+
+            myResponse = n_Service.search(mySearch)
+            If myResponse.status.isSuccess = False Then
+                LogMessage("Item search failed for " & eItemList(i).OrderItemId & ": " & myResponse.status.statusDetail(0).message)
+                Return False
+            End If
+
+            If myResponse.totalRecords > 0 Then
+                eItemList(i).ItemId = myResponse.recordList(0).internalId
+                LogMessage("Found item " & eItemList(i).OrderItemId & ": internal id " & eItemList(i).ItemId)
+            Else
+                newItem = New com.netsuite.webservices.InventoryItem
+                newItem.itemId = eItemList(i).OrderItemId
+                newItem.class = New com.netsuite.webservices.RecordRef With {.internalId = sGizaItemClassInternal}
+                newItem.assetAccount = New com.netsuite.webservices.RecordRef With {.internalId = sGizaInvGLInternal}
+                newItem.cogsAccount = New com.netsuite.webservices.RecordRef With {.internalId = sGizaCOSGLInternal}
+                newItem.incomeAccount = New com.netsuite.webservices.RecordRef With {.internalId = sGizaRevGLInternal}
+                newItem.department = New com.netsuite.webservices.RecordRef With {.internalId = sGizaDeptInternal}
+                newItem.salesTaxCode = New com.netsuite.webservices.RecordRef With {.internalId = sGizaTaxCodeInternal}
+
+                myResponse = n_Service.add(newItem)
+                If myResponse.status.isSuccess = False Then
+                    LogMessage("Cannot create item " & eItemList(i).OrderItemId & ": " & myResponse.status.statusDetail(0).message)
+                    Return False
+                End If
+                eItemList(i).ItemId = myResponse.baseRef.internalId
+                LogMessage("Created item " & eItemList(i).OrderItemId & ": internal id " & eItemList(i).ItemId)
+            End If
+        Next
+
+        Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Adds one quote for the purchase order: the properties file's form, sales rep and department,
+    ''' the PO number and date, and one line per item with its option text under the description.
+    ''' </summary>
+    Private Sub CreateGizaEstimate()
+        Dim myEstimate As New com.netsuite.webservices.Estimate
+        Dim myLines As New List(Of com.netsuite.webservices.EstimateItem)
+        Dim myLine As com.netsuite.webservices.EstimateItem
+        Dim myResponse As Object
+        Dim i As Integer
+
+        myEstimate.customForm = New com.netsuite.webservices.RecordRef With {.internalId = sGizaCustomFormInternal}
+        myEstimate.salesRep = New com.netsuite.webservices.RecordRef With {.internalId = sGizaSalesRepInternal}
+        myEstimate.department = New com.netsuite.webservices.RecordRef With {.internalId = sGizaDeptInternal}
+        myEstimate.otherRefNum = eSalesOrder.Other2
+        If IsDate(eSalesOrder.TransDate) Then
+            myEstimate.tranDate = CDate(eSalesOrder.TransDate)
+            myEstimate.tranDateSpecified = True
+        End If
+
+        For i = 0 To UBound(eItemList)
+            If eItemList(i) Is Nothing Then Exit For
+            myLine = New com.netsuite.webservices.EstimateItem
+            myLine.item = New com.netsuite.webservices.RecordRef With {.internalId = eItemList(i).ItemId}
+            myLine.quantity = Val(eItemList(i).Quantity)
+            myLine.quantitySpecified = True
+            myLine.rate = eItemList(i).Rate
+            myLine.description = eItemList(i).Description
+            If eItemList(i).Option6 <> "" Then myLine.description = myLine.description & vbCrLf & eItemList(i).Option6.TrimEnd()
+            myLine.price = New com.netsuite.webservices.RecordRef With {.internalId = sGizaPriceLevelInternal}
+            myLine.taxCode = New com.netsuite.webservices.RecordRef With {.internalId = sGizaTaxCodeInternal}
+            myLines.Add(myLine)
+        Next
+        myEstimate.itemList = New com.netsuite.webservices.EstimateItemList With {.item = myLines.ToArray()}
+
+        myResponse = n_Service.add(myEstimate)
+        If myResponse.status.isSuccess Then
+            LogMessage("Quote created for PO " & eSalesOrder.Other2 & ": internal id " & myResponse.baseRef.internalId)
+        Else
+            LogMessage("Quote not created for PO " & eSalesOrder.Other2 & ": " & myResponse.status.statusDetail(0).message)
+        End If
+
+    End Sub
+
 End Class

@@ -58,7 +58,7 @@ Partial Public Class SalesOrderCreate
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ViewExceptionsFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CreateMelvodorPOFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateSpicersPOFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents DeleteExceptionsFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator

@@ -1,0 +1,5 @@
+''' <summary>
+''' The customer of an ezSalesOrder (its ObjectCustomer).
+''' </summary>
+Public Class ezCustomer
+End Class
