@@ -14,9 +14,13 @@ Public Class StandIns
     ''' <summary>The folder of the stand-ins: mail/ holds the SMTP stand-in's messages, ftp/ the FTP root.</summary>
     Public Shared ReadOnly Folder As String = Environment.GetEnvironmentVariable("STANDIN_DIR")
     ''' <summary>The folder of the exe, where the program reads and writes its files.</summary>
-    Public Shared ReadOnly ExeFolder As String = AppDomain.CurrentDomain.BaseDirectory
+    Public Shared ReadOnly ExeFolder As String = IO.Path.GetDirectoryName(GetType(StandIns).Assembly.Location) & IO.Path.DirectorySeparatorChar
 
     Public Sub New()
+        ' The xUnit runner under Mono gives the base directory without its final separator, unlike a
+        ' started exe, and the program joins file names to it directly.
+        Dim setup As AppDomainSetup = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
+        setup.ApplicationBase = ExeFolder
         Global.DorreRia.My.MySettings.Default("DorreRia_com_netsuite_webservices_NetSuiteService") = Environment.GetEnvironmentVariable("NETSUITE_URL")
     End Sub
 
