@@ -50,10 +50,10 @@ Namespace Utilities.FTP
             Return True
         End Function
 
-        ' The size request fails with "file unavailable" when there is no such file.
+        ' The modification-time request fails with "file unavailable" when there is no such file.
         Public Function FtpFileExists(filename As String) As Boolean
             Try
-                GetRequest(filename, WebRequestMethods.Ftp.GetFileSize).GetResponse().Close()
+                GetRequest(filename, WebRequestMethods.Ftp.GetDateTimestamp).GetResponse().Close()
                 Return True
             Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso CType(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
                 Return False

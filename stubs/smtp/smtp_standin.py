@@ -35,6 +35,8 @@ def main():
                     '/CN=smtp.office365.com', '-keyout', key, '-out', cert], check=True, capture_output=True)
     context = ssl.create_default_context(ssl.Purpose.CLIENT_AUTH)
     context.load_cert_chain(cert, key)
+    # Mono's TLS client offers only older signature algorithms, which OpenSSL's default level refuses.
+    context.set_ciphers('DEFAULT:@SECLEVEL=0')
 
     def authenticate(server, session, envelope, mechanism, auth_data):
         ok = (isinstance(auth_data, LoginPassword) and auth_data.login.decode() == args.user
