@@ -22,4 +22,7 @@ for p in "$port" 587 21; do
   for i in $(seq 50); do (exec 3<>"/dev/tcp/127.0.0.1/$p") 2>/dev/null && break; sleep 0.2; done
   (exec 3<>"/dev/tcp/127.0.0.1/$p") 2>/dev/null || { echo "stand-in on port $p did not start; see $dir" >&2; cat "$dir"/*.log >&2; exit 1; }
 done
+for name in netsuite smtp ftp; do
+  kill -0 "$(cat "$dir/$name.pid")" 2>/dev/null || { echo "stand-in $name stopped; see $dir/$name.log" >&2; cat "$dir/$name.log" >&2; exit 1; }
+done
 echo "stand-ins started: NetSuite http://127.0.0.1:$port, SMTP 127.0.0.1:587, FTP 127.0.0.1:21 ($dir)"

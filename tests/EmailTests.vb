@@ -22,10 +22,8 @@ Public Class EmailTests
     <Fact>
     Public Sub SendDeliversTheMessageWithBothAttachments()
         Dim form As DorreRia.SalesOrderCreate = OpenPanel()
-        Dim quote As String = Path.Combine(Path.GetTempPath(), "quote-GZ-5001.txt")
-        Dim terms As String = Path.Combine(Path.GetTempPath(), "terms.txt")
-        File.WriteAllText(quote, "DESK-3060 x2")
-        File.WriteAllText(terms, "Net 30")
+        Dim quote As String = StandIns.NewFile("quote-GZ-5001.txt", "DESK-3060 x2")
+        Dim terms As String = StandIns.NewFile("terms.txt", "Net 30")
         Using New DialogAnswers(quote, terms)
             form.btnAdd.PerformClick()
             form.btnAdd.PerformClick()

@@ -21,14 +21,8 @@ Public Class GizaFeedTests
         " </ofda:PurchaseOrder>" & vbCrLf &
         "</ofda:PurchaseOrderFeed>"
 
-    Private Shared Function WriteFeed(text As String) As String
-        Dim path As String = System.IO.Path.GetTempFileName()
-        File.WriteAllText(path, text)
-        Return path
-    End Function
-
     Private Shared Function OpenFeed(form As DorreRia.SalesOrderCreate, feed As String) As DialogAnswers
-        Dim answers As New DialogAnswers(WriteFeed(feed))
+        Dim answers As New DialogAnswers(StandIns.NewFile(Guid.NewGuid().ToString("N") & ".xml", feed))
         form.btnGizaOpenFeed.PerformClick()
         Return answers
     End Function

@@ -6,9 +6,7 @@ Imports Xunit
 Public Class MainFormTests
 
     Private Shared Function TempFile(extension As String, text As String) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
-        IO.File.WriteAllText(file, text)
-        Return file
+        Return StandIns.NewFile(Guid.NewGuid().ToString("N") & extension, text)
     End Function
 
     <Fact>
@@ -48,7 +46,7 @@ Public Class MainFormTests
     Public Sub SaveWritesTheListToTheChosenFile()
         Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
         form.ListBox1.Items.AddRange({"PO-1001" & vbTab & "Dealer A", "PO-1002" & vbTab & "Dealer B"})
-        Dim target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+        Dim target As String = TempFile(".txt", Nothing)
 
         Using New DialogAnswers(target)
             form.SaveToolStripMenuItem.PerformClick()

@@ -24,6 +24,19 @@ Public Class StandIns
         Global.DorreRia.My.MySettings.Default("DorreRia_com_netsuite_webservices_NetSuiteService") = Environment.GetEnvironmentVariable("NETSUITE_URL")
     End Sub
 
+    ''' <summary>
+    ''' Writes a file for a dialog to pick (text Nothing writes none) in a small folder of its own:
+    ''' Mono's file dialog lists the folder it opens in, and pressing Open before a large one such as
+    ''' /tmp is listed hangs the dialog. The folder's path has no dot, as File > Open takes the
+    ''' extension from the path's first dot.
+    ''' </summary>
+    Public Shared Function NewFile(name As String, text As String) As String
+        Dim file As String = IO.Path.Combine(Folder, "files", name)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(file))
+        If text IsNot Nothing Then IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
     ''' <summary>Creates and shows the main form, which runs its Load.</summary>
     Public Shared Function OpenMainForm() As DorreRia.SalesOrderCreate
         Dim form As New DorreRia.SalesOrderCreate
