@@ -4,7 +4,7 @@
 # and token it knows and whose HMAC-SHA256 signature matches; otherwise it faults as NetSuite does
 # for a failed login. Records live in memory, seeded from the JSON data file; writes are logged.
 #   python3 netsuite_standin.py --port 8091 --data data.json
-import argparse, base64, hashlib, hmac, json, sys, threading
+import argparse, base64, hashlib, hmac, json, threading
 from datetime import datetime, timezone
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 from xml.etree import ElementTree as ET
