@@ -61,9 +61,10 @@ Public Class MainFormTests
         Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
         form.ListBox1.Items.Add("PO-1001" & vbTab & "Dealer A" & vbTab & "SO901")
         form.ListBox1.SelectedIndex = 0
-        form.TrackBar1.Value = 2
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.TrackBar1, {EventArgs.Empty})
+        Dim scroll As Reflection.MethodInfo = GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim doubleClick As Reflection.MethodInfo = GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        form.TrackBar1.Value = 2
+        scroll.Invoke(form.TrackBar1, {EventArgs.Empty})
 
         doubleClick.Invoke(form.ListBox1, {EventArgs.Empty})
 
@@ -72,7 +73,7 @@ Public Class MainFormTests
 
         ' A column past the line's last copies its first column.
         form.TrackBar1.Value = 5
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.TrackBar1, {EventArgs.Empty})
+        scroll.Invoke(form.TrackBar1, {EventArgs.Empty})
         doubleClick.Invoke(form.ListBox1, {EventArgs.Empty})
         Assert.Equal("PO-1001", Clipboard.GetText())
         form.Close()
