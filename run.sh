@@ -4,6 +4,8 @@
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
 export NETSUITE_PORT=${NETSUITE_PORT:-8091}
+# The program is written for the US culture (TimedEvents.txt's "6:00:00 AM" times); Mono takes it from LANG.
+export LANG=en_US.UTF-8
 dotnet build "$root/src/DorreRia.vbproj" -nologo -v q
 "$root/stubs/start-standins.sh"
 out=$root/src/bin/Debug/net48

@@ -12,11 +12,11 @@ Public Class SchedulerTests
         Assert.True(form.grpSetTimes.Visible)
         Assert.Equal(New String() {"6:00:00 AM", "Giza Feed"}, {form.txtNextFireTime.Text, form.txtJobToFire.Text})
 
-        ' The tick fires the job whose time is the current second.
+        ' The tick fires the job whose time, written as TimedEvents.txt writes it, is the current second.
         Do While Now.Millisecond > 500
             Threading.Thread.Sleep(20)
         Loop
-        form.txtNextFireTime.Text = Now.ToLongTimeString
+        form.txtNextFireTime.Text = Now.ToString("h:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
         form.Button11.PerformClick()
 
         Assert.Equal(New Object() {"Giza Feed"}, form.lstCompletedJobs.Items.Cast(Of Object)().ToArray())

@@ -3,7 +3,7 @@
 set -u
 root=$(cd "$(dirname "$0")/.." && pwd)
 export STANDIN_DIR=${STANDIN_DIR:-$(mktemp -d /tmp/dorreria-tests-XXXXXX)} NETSUITE_PORT=${NETSUITE_PORT:-8091}
-export NETSUITE_URL=http://127.0.0.1:$NETSUITE_PORT/services/NetSuitePort_2025_2
+export LANG=en_US.UTF-8 NETSUITE_URL=http://127.0.0.1:$NETSUITE_PORT/services/NetSuitePort_2025_2
 dotnet build "$root/tests/DorreRia.Tests.vbproj" -nologo -v q || exit 1
 "$root/stubs/start-standins.sh" || exit 1
 trap '"$root/stubs/stop-standins.sh"' EXIT
