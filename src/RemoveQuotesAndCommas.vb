@@ -24,7 +24,8 @@ Public Class RemoveQuotesAndCommas
             Front = Mid(myLineToParse, BeginningOfStringFound + 1)
             MidPart = Left(myLineToParse, BeginningOfStringFound - 1)
             EndOfStringFound = InStr(Front, Chr(34))
-            Back = Mid(Front, EndOfStringFound + 1)
+            If EndOfStringFound = 0 Then EndOfStringFound = Len(Front) + 1
+            Back = ParseThisLine(Mid(Front, EndOfStringFound + 1))
             Front = Left(Front, EndOfStringFound - 1)
             Front = Replace(Front, Chr(44), " ")
             strReturned = MidPart & Front & Back
@@ -33,7 +34,6 @@ Public Class RemoveQuotesAndCommas
             strReturned = myLineToParse
         End If
 
-        Stop
         Return strReturned
 
     End Function

@@ -163,10 +163,10 @@ Partial Public Class SalesOrderCreate
 
         Try
 
-            ' The name is split at the first "."; with no dot, InStr returns 0 and Left(…, -1)
+            ' The name is split at the last "."; with no dot, InStrRev returns 0 and Left(…, -1)
             ' throws, so the catch keeps the whole name.
-            myFileName2 = Microsoft.VisualBasic.Left(myFileName, InStr(myFileName, ".") - 1)
-            myFileExtension = Mid(myFileName, InStr(myFileName, ".") + 1)
+            myFileName2 = Microsoft.VisualBasic.Left(myFileName, InStrRev(myFileName, ".") - 1)
+            myFileExtension = Mid(myFileName, InStrRev(myFileName, ".") + 1)
 
         Catch
 
@@ -189,24 +189,24 @@ Partial Public Class SalesOrderCreate
 
                 Try
                     Dim pathNoFile As String = myFileName
-                    Dim myReader As New System.IO.StreamReader(pathNoFile)
-                    ' Only the first line is read. Segments are split on "~" and empty pieces are
-                    ' skipped, so "ISA*1~GS*2~" lists two items.
-                    Dim strings() As String = Split(myReader.ReadLine.Trim(), "~")
+                    Using myReader As New System.IO.StreamReader(pathNoFile)
+                        ' Only the first line is read. Segments are split on "~" and empty pieces are
+                        ' skipped, so "ISA*1~GS*2~" lists two items.
+                        Dim strings() As String = Split(myReader.ReadLine.Trim(), "~")
 
-                    Dim ct As Integer
-                    For ct = 0 To UBound(strings, 1)
+                        Dim ct As Integer
+                        For ct = 0 To UBound(strings, 1)
 
-                        If strings(ct).Length > 0 Then
-                            ListBox1.Items.Add(strings(ct))
-                        End If
+                            If strings(ct).Length > 0 Then
+                                ListBox1.Items.Add(strings(ct))
+                            End If
 
-                    Next ct
+                        Next ct
 
-                    ' This throws when no segments were found; the catch turns that into a
-                    ' message.
-                    ListBox1.SelectedIndex = 0
-                    myReader.Close()
+                        ' This throws when no segments were found; the catch turns that into a
+                        ' message.
+                        ListBox1.SelectedIndex = 0
+                    End Using
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Read Error")
                 End Try

@@ -108,7 +108,7 @@ Partial Public Class SalesOrderCreate
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Dim ttt As Integer
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         myFileName = SaveFileDialog1.FileName
         If myFileName <> "SaveFileDialog1" Then
             Try
@@ -511,7 +511,7 @@ Top:
         Dim eventList() As String = Split(txtEvents.Text, ",")
         Dim eventDateTime() As String = Split(eventList(0), "_")
         txtNextFireTime.Text = eventDateTime(0)
-        txtJobToFire.Text = eventDateTime(1)
+        If UBound(eventDateTime) > 0 Then txtJobToFire.Text = eventDateTime(1)
 
     End Sub
 

@@ -160,10 +160,13 @@ Partial Public Class SalesOrderCreate
             MailToSend.Attachments.Add(item)
         Next
 
-        objSmtpClient.Send(MailToSend)
-        ' Disposing the message also releases the attachment file handles opened above.
-        MailToSend.Dispose()
-        objSmtpClient.Dispose()
+        Try
+            objSmtpClient.Send(MailToSend)
+        Finally
+            ' Disposing the message also releases the attachment file handles opened above.
+            MailToSend.Dispose()
+            objSmtpClient.Dispose()
+        End Try
         txtMessage.Text = ""
         grpEmail.Visible = False
 

@@ -20,9 +20,9 @@ Public Class frmLogViewer
         If Selection = "" Then Selection = "Customer Exceptions"
         Select Case Selection
             Case "Customer Exceptions"
-                CSV_File = "Customer_exceptions_Detail.txt"
-            Case "Customer Detail Exceptions"
                 CSV_File = "CustomerExceptions.txt"
+            Case "Customer Detail Exceptions"
+                CSV_File = "Customer_exceptions_Detail.txt"
             Case "Sales Order Exceptions"
                 CSV_File = "exeptions.txt"
             Case "Sales Order Detail Exceptions"
@@ -36,8 +36,9 @@ Public Class frmLogViewer
         ' Dir returns an empty string when the file is missing, which leads to the no data notice.
         If Dir(myPath & CSV_File) > "" Then
             FileOpen(FN, myPath & CSV_File, OpenMode.Input)
-            ' The first line is read before the loop so the text does not begin with a blank line.
-            DataRow = LineInput(FN)
+            ' The first line is read before the loop so the text does not begin with a blank line; an
+            ' empty file has none.
+            DataRow = If(EOF(FN), "", LineInput(FN))
             TextBox1.Text = DataRow
             Do While Not EOF(FN)
                 DataRow = LineInput(FN)

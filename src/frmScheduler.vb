@@ -67,11 +67,12 @@ Public Class frmScheduler
             Loop
             FileClose(infile)
 
-            ' Line N fills event N+1, so the file needs at least six lines in the order
-            ' SaveSettings writes them.
+            ' Line N fills event N+1, in the order SaveSettings writes them.
             For intCount = 0 To 5
 
                 strPairData = Split(strDataArray(intCount), vbTab)
+                ' A missing or short line ends the loading; its event and the later ones keep their values.
+                If UBound(strPairData) < 3 Then Exit For
 
                 Select Case intCount
                     Case 0

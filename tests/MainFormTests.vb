@@ -13,7 +13,8 @@ Public Class MainFormTests
     Public Sub OpeningAnEdiFileListsItsSegments()
         Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
 
-        Using New DialogAnswers(TempFile(".x12", "ISA*00*PO~GS*PO*DEALER~ST*850*0001~~"))
+        ' The file lies in a folder whose name has a dot; the extension is the file name's own.
+        Using New DialogAnswers(StandIns.NewFile(Path.Combine("dealer.feeds", Guid.NewGuid().ToString("N") & ".x12"), "ISA*00*PO~GS*PO*DEALER~ST*850*0001~~"))
             form.OpenToolStripMenuItem.PerformClick()
         End Using
 
@@ -82,6 +83,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub LogViewerShowsTheChosenLogAndWrapsOnRequest()
         File.WriteAllLines(StandIns.ExeFolder & "exeptions.txt", {"PO-1001 not created", "PO-1002 not created"})
+        File.WriteAllLines(StandIns.ExeFolder & "CustomerExceptions.txt", {"C-100 not created"})
         File.Delete(StandIns.ExeFolder & "Customer_exceptions_Detail.txt")
         Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
 
@@ -90,7 +92,9 @@ Public Class MainFormTests
         Dim viewer As DorreRia.frmLogViewer = Application.OpenForms.OfType(Of DorreRia.frmLogViewer)().Single()
         Assert.Equal("PO-1001 not created" & vbNewLine & "PO-1002 not created", viewer.TextBox1.Text)
         viewer.ComboBox1.SelectedItem = "Customer Exceptions"
-        Assert.Equal("No Data for Customer Exceptions", viewer.TextBox1.Text)
+        Assert.Equal("C-100 not created", viewer.TextBox1.Text)
+        viewer.ComboBox1.SelectedItem = "Customer Detail Exceptions"
+        Assert.Equal("No Data for Customer Detail Exceptions", viewer.TextBox1.Text)
         viewer.CheckBox1.Checked = True
         Assert.True(viewer.TextBox1.WordWrap)
         viewer.CheckBox1.Checked = False

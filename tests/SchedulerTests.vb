@@ -27,6 +27,25 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
+    Public Sub WithNoTimedEventsFileTheSchedulerOpensEmpty()
+        Dim timedEvents As String = StandIns.ExeFolder & "TimedEvents.txt"
+        File.Move(timedEvents, timedEvents & ".kept")
+        Try
+            Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
+            Using answers As New DialogAnswers()
+                form.AutomationSchedulerToolStripMenuItem.PerformClick()
+                Assert.Empty(answers.Messages)
+            End Using
+
+            Assert.True(form.grpSetTimes.Visible)
+            Assert.Equal(New String() {"", ""}, {form.txtNextFireTime.Text, form.txtJobToFire.Text})
+            form.Close()
+        Finally
+            File.Move(timedEvents & ".kept", timedEvents)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AJobWhoseTimeHasPassedIsSkippedNotFired()
         Dim form As DorreRia.SalesOrderCreate = StandIns.OpenMainForm()
         form.AutomationSchedulerToolStripMenuItem.PerformClick()
@@ -79,5 +98,15 @@ Public Class SchedulerTests
                      {reopened.txtEvent1_Description.Text, reopened.txtEvent1_Frequency.Text, reopened.txtEvent1_Time1.Text,
                       reopened.txtEvent1_Time2.Text, reopened.txtEvent6_Description.Text, reopened.txtEvent6_Time1.Text})
         reopened.Close()
+
+        ' A file cut short keeps the designer's values for the events it lacks.
+        File.WriteAllLines(StandIns.ExeFolder & "events.txt", {"Giza Feed" & vbTab & "Daily" & vbTab & "7:00:00 AM" & vbTab & "7:00:00 PM", "Delete Orders"})
+        Dim shortened As New DorreRia.frmScheduler
+        Using answers As New DialogAnswers()
+            shortened.Show()
+            Assert.Empty(answers.Messages)
+        End Using
+        Assert.Equal(New String() {"7:00:00 AM", "Get Shop.com Orders"}, {shortened.txtEvent1_Time1.Text, shortened.txtEvent2_Description.Text})
+        shortened.Close()
     End Sub
 End Class

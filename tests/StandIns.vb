@@ -27,8 +27,7 @@ Public Class StandIns
     ''' <summary>
     ''' Writes a file for a dialog to pick (text Nothing writes none) in a small folder of its own:
     ''' Mono's file dialog lists the folder it opens in, and pressing Open before a large one such as
-    ''' /tmp is listed hangs the dialog. The folder's path has no dot, as File > Open takes the
-    ''' extension from the path's first dot.
+    ''' /tmp is listed hangs the dialog. A name may begin with a subfolder.
     ''' </summary>
     Public Shared Function NewFile(name As String, text As String) As String
         Dim file As String = IO.Path.Combine(Folder, "files", name)
