@@ -467,7 +467,7 @@ Partial Public Class SalesOrderCreate
 
     End Sub
 
-    Private Sub deletLoginFiles()
+    Private Sub DeleteLoginFiles()
 
         ' Dir returns "" when the file is absent, so Kill runs only on files that exist.
         If Dir(myPath & "ezlgid", FileAttribute.Normal) > "" Then

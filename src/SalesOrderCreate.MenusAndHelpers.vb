@@ -143,12 +143,12 @@ Partial Public Class SalesOrderCreate
         txtSalesInternalID.Text = TrackBar1.Value.ToString
     End Sub
 
-    Private Sub Button11_Click_1(sender As Object, e As EventArgs) Handles Button11.Click
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         tmrEvents_Tick(Nothing, Nothing)
     End Sub
 
     Private Sub DeleteLoginInfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteLoginInfoToolStripMenuItem.Click
-        deletLoginFiles()
+        DeleteLoginFiles()
     End Sub
 
     Private Sub TestRegisterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestRegisterToolStripMenuItem.Click

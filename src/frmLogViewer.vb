@@ -1,6 +1,6 @@
 Public Class frmLogViewer
     Dim myPath As String = System.AppDomain.CurrentDomain.BaseDirectory
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLogViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetLogFile()
     End Sub
 

@@ -4,7 +4,7 @@ Imports System.IO
 ''' </summary>
 Public Class frmScheduler
 
-    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEventsSave.Click
+    Private Sub btnEventsSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEventsSave.Click
         ' The file is written only after OK; Cancel leaves it unchanged.
         If MsgBox("Save these settings?", vbOKCancel) = MsgBoxResult.Ok Then Me.SaveSettings()
     End Sub
