@@ -156,8 +156,7 @@ Partial Public Class SalesOrderCreate
         MailToSend.Body = txtMessage.Text
         ' if the user added attachments, to the attachment listbox.  Attach them.
         For intLoop = 0 To lstAttachment.Items.Count - 1
-            Dim item As Object = New System.Net.Mail.Attachment(lstAttachment.Items(intLoop))
-            MailToSend.Attachments.Add(item)
+            MailToSend.Attachments.Add(New System.Net.Mail.Attachment(lstAttachment.Items(intLoop)))
         Next
 
         Try
@@ -177,7 +176,7 @@ Partial Public Class SalesOrderCreate
         n_Service.Timeout = 7200000
         n_Service.CookieContainer = New System.Net.CookieContainer()
         Dim n_Preferences As New com.netsuite.webservices.Preferences
-        Dim n_SearchPreferences As Object = New com.netsuite.webservices.SearchPreferences
+        Dim n_SearchPreferences As New com.netsuite.webservices.SearchPreferences
 
         n_Service.searchPreferences = n_SearchPreferences
         n_Preferences.warningAsErrorSpecified = True
@@ -233,7 +232,7 @@ Partial Public Class SalesOrderCreate
             ListBox1.Items.Clear()
             sText = System.IO.File.ReadAllText(dFileDialog.FileName)
             sText = Replace(sText, vbNullChar, "")
-            If sText.StartsWith("" & Chr(127) & "~") Then
+            If sText.StartsWith(Chr(127) & "~") Then
                 sText = Mid(sText, 3)
             End If
             sText = System.Text.RegularExpressions.Regex.Replace(sText, "[\u201C]", """") 'open double quote 
@@ -277,10 +276,8 @@ Partial Public Class SalesOrderCreate
         Dim iSO As Integer
         Dim bCleanDescriptionOption As Boolean
         Dim aLines() As String
-        Dim sProperty() As String
         Dim i As Integer
         Dim sProp() As String
-        Dim sVar As String
 
         '***** LOAD PROPERTIES FILE
         Try
@@ -292,8 +289,7 @@ Partial Public Class SalesOrderCreate
                 ' Only the text between the first and second "=" is used as the value; key names
                 ' must match exactly, including case, and unknown keys are ignored.
                 sProp = Split(aLines(i), "=")
-                sVar = sProp(0)
-                Select Case sVar
+                Select Case sProp(0)
                     Case "netsuite.salesRep"
                         sGizaSalesRepInternal = sProp(1)
                     Case "netsuite.form"

@@ -188,8 +188,7 @@ Partial Public Class SalesOrderCreate
             Case "EDI"
 
                 Try
-                    Dim pathNoFile As String = myFileName
-                    Using myReader As New System.IO.StreamReader(pathNoFile)
+                    Using myReader As New System.IO.StreamReader(myFileName)
                         ' Only the first line is read. Segments are split on "~" and empty pieces are
                         ' skipped, so "ISA*1~GS*2~" lists two items.
                         Dim strings() As String = Split(myReader.ReadLine.Trim(), "~")
@@ -382,17 +381,17 @@ Partial Public Class SalesOrderCreate
     End Sub
 
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
-        Dim myCompFileCount As Integer
+        Dim myColumnIndex As Integer
 
         ' Val returns 0 for non-numeric text, so the first tab-separated column is the default.
-        myCompFileCount = Val(txtSalesInternalID.Text)
+        myColumnIndex = Val(txtSalesInternalID.Text)
 
         Try
 
             myArray = Split(ListBox1.SelectedItem, vbTab)
 
-            Clipboard.SetText(myArray(myCompFileCount))
-            TextBox1.Text = myArray(myCompFileCount)
+            Clipboard.SetText(myArray(myColumnIndex))
+            TextBox1.Text = myArray(myColumnIndex)
 
         Catch
             Clipboard.SetText(myArray(0))
@@ -424,7 +423,6 @@ Partial Public Class SalesOrderCreate
     Private Sub SaveThisPassword()
 
         Dim valString As String
-        Dim eString As String
         Dim myEmail As String
         Dim I As Integer
         Dim myData As String
@@ -446,8 +444,6 @@ Partial Public Class SalesOrderCreate
         ' Close the file.
         FileClose(1)
 
-        sString = ""
-
         FileOpen(2, myPath & "ezlgid", OpenMode.Output)
 
         myEmail = txtEmail.Text
@@ -455,13 +451,11 @@ Partial Public Class SalesOrderCreate
         For I = 1 To Len(myEmail)
             ' Each character code is raised by 1, so "a" is stored as "b". GetLastPassword lowers
             ' it by 1, and the two must change together.
-            myData = CStr(Chr(CInt(CStr(Asc(Mid(myEmail, I, 1)) + 1))))
+            myData = Chr(Asc(Mid(myEmail, I, 1)) + 1)
             sString = sString & myData
         Next
 
-        eString = sString
-
-        Print(2, eString)
+        Print(2, sString)
 
         FileClose(2)
 
@@ -487,25 +481,22 @@ Partial Public Class SalesOrderCreate
         Dim I As Integer
         Dim myData As String
         Dim idString As String
-        Dim sBuffer As String
-        Dim eString As String
 
         sString = ""
 
         If Dir(myPath & "ezpwd", FileAttribute.Normal) > "" Then
             FileOpen(1, myPath & "ezpwd", OpenMode.Input)
             Input(1, valString)
-            sBuffer = valString
             FileClose(1)
 
             Try
                 ' If the stored text is not Base64, or cannot be unprotected for this user, it is
                 ' read as characters each raised by 1 and lowered back.
-                sString = Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(sBuffer), Nothing, DataProtectionScope.CurrentUser))
+                sString = Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(valString), Nothing, DataProtectionScope.CurrentUser))
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is CryptographicException
                 sString = ""
-                For I = 1 To Len(sBuffer)
-                    myData = CStr(Chr(CInt(CStr(Asc(Mid(sBuffer, I, 1)) - 1))))
+                For I = 1 To Len(valString)
+                    myData = Chr(Asc(Mid(valString, I, 1)) - 1)
                     sString = sString & myData
                 Next
             End Try
@@ -524,13 +515,11 @@ Partial Public Class SalesOrderCreate
             idString = LineInput(2)
 
             For I = 1 To Len(idString)
-                myData = CStr(Chr(CInt(CStr(Asc(Mid(idString, I, 1)) - 1))))
+                myData = Chr(Asc(Mid(idString, I, 1)) - 1)
                 sString = sString & myData
             Next
 
-            eString = sString
-
-            txtEmail.Text = eString
+            txtEmail.Text = sString
 
             ' Close the file.
             FileClose(2)
@@ -594,7 +583,7 @@ Partial Public Class SalesOrderCreate
             n_Service.CookieContainer = New System.Net.CookieContainer()
 
             Dim myPreferences As netsuite.Preferences = New netsuite.Preferences
-            Dim mySearchPreferences As Object = New netsuite.SearchPreferences
+            Dim mySearchPreferences As New netsuite.SearchPreferences
 
             n_Service.searchPreferences = mySearchPreferences
 

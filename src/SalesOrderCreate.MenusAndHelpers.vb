@@ -53,12 +53,10 @@ Partial Public Class SalesOrderCreate
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        Dim ttt
-        Dim ccc As Integer
-        ttt = MsgBox("Delete These Orders?", MsgBoxStyle.OkCancel)
-        If ttt = vbOK Then
-            For ccc = 0 To ListBox1.Items.Count - 1
-                ListBox1.SelectedIndex = ccc
+        Dim myIndex As Integer
+        If MsgBox("Delete These Orders?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+            For myIndex = 0 To ListBox1.Items.Count - 1
+                ListBox1.SelectedIndex = myIndex
                 myArray = Split(ListBox1.SelectedItem.ToString, vbTab)
                 DeleteSalesOrder()
             Next
@@ -72,9 +70,7 @@ Partial Public Class SalesOrderCreate
     End Sub
 
     Private Sub DeleteExceptionsFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteExceptionsFilesToolStripMenuItem.Click
-        Dim ttt
-        ttt = MsgBox("Are you sure you wish to delete all exceptions files?", MsgBoxStyle.OkCancel)
-        If ttt = vbOK Then
+        If MsgBox("Are you sure you wish to delete all exceptions files?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             If Dir(myPath & "exeption_Detail.txt") > "" Then Kill(myPath & "exeption_Detail.txt")
             If Dir(myPath & "exeptions.txt") > "" Then Kill(myPath & "exeptions.txt")
             If Dir(myPath & "CustomerExceptions.txt") > "" Then Kill(myPath & "CustomerExceptions.txt")
@@ -107,7 +103,7 @@ Partial Public Class SalesOrderCreate
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim ttt As Integer
+        Dim myIndex As Integer
         If SaveFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         myFileName = SaveFileDialog1.FileName
         If myFileName <> "SaveFileDialog1" Then
@@ -116,8 +112,8 @@ Partial Public Class SalesOrderCreate
                 fNum = FreeFile() ' Get a usable file number
                 FileOpen(fNum, myFileName, OpenMode.Output) ' Open in write mode
 
-                For ttt = 0 To ListBox1.Items.Count - 1
-                    ListBox1.SelectedIndex = ttt
+                For myIndex = 0 To ListBox1.Items.Count - 1
+                    ListBox1.SelectedIndex = myIndex
                     Print(fNum, ListBox1.SelectedItem & vbCrLf)
                 Next
 
@@ -331,8 +327,7 @@ Top:
         Dim S As String
         Try
             n = FreeFile()
-            Dim myS As String = myPath & "IntCtrlNum.txt"
-            FileOpen(n, myS, OpenMode.Random)
+            FileOpen(n, myPath & "IntCtrlNum.txt", OpenMode.Random)
             FileGet(n, S, 1)
             If S Is Nothing Then
                 sIntChangeControlNo = ""
@@ -351,16 +346,14 @@ Top:
 
         Try
             Dim t2 As Integer
-            Dim myFile As String = myPath & "IntCtrlNum.txt"
             t2 = FreeFile()
-            FileOpen(t2, myFile, OpenMode.Random)
+            FileOpen(t2, myPath & "IntCtrlNum.txt", OpenMode.Random)
             FilePut(t2, formatInterchangeControlNumber, 1)
             FileClose(t2)
         Catch ex As Exception
         End Try
 
-        sIntChangeControlNo = formatInterchangeControlNumber
-        Return sIntChangeControlNo
+        Return formatInterchangeControlNumber
     End Function
 
     Public Function FixDate(ByVal strDate As String) As String
@@ -497,7 +490,6 @@ Top:
         lstCompletedJobs.Items.Clear()
         If Dir(myPath & "TimedEvents.txt") > "" Then
             Dim TempNo As Integer
-            Dim mText As String = myPath & "TimedEvents.txt"
             TempNo = FreeFile()
             Dim rLine As String = ""
             txtEvents.Text = ""

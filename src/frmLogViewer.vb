@@ -5,8 +5,8 @@ Public Class frmLogViewer
     End Sub
 
     Sub GetLogFile()
-        Dim CSV_File As String
-        Dim FN As Object = FreeFile()
+        Dim LogFileName As String
+        Dim FN As Integer = FreeFile()
         Dim DataRow As String
         Dim Selection As String
         Try
@@ -20,22 +20,22 @@ Public Class frmLogViewer
         If Selection = "" Then Selection = "Customer Exceptions"
         Select Case Selection
             Case "Customer Exceptions"
-                CSV_File = "CustomerExceptions.txt"
+                LogFileName = "CustomerExceptions.txt"
             Case "Customer Detail Exceptions"
-                CSV_File = "Customer_exceptions_Detail.txt"
+                LogFileName = "Customer_exceptions_Detail.txt"
             Case "Sales Order Exceptions"
-                CSV_File = "exeptions.txt"
+                LogFileName = "exeptions.txt"
             Case "Sales Order Detail Exceptions"
-                CSV_File = "exeption_Detail.txt"
+                LogFileName = "exeption_Detail.txt"
             Case Else
-                CSV_File = "exeptions.txt"
+                LogFileName = "exeptions.txt"
         End Select
 
         TextBox1.Text = ""
 
         ' Dir returns an empty string when the file is missing, which leads to the no data notice.
-        If Dir(myPath & CSV_File) > "" Then
-            FileOpen(FN, myPath & CSV_File, OpenMode.Input)
+        If Dir(myPath & LogFileName) > "" Then
+            FileOpen(FN, myPath & LogFileName, OpenMode.Input)
             ' The first line is read before the loop so the text does not begin with a blank line; an
             ' empty file has none.
             DataRow = If(EOF(FN), "", LineInput(FN))

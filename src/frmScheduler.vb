@@ -15,7 +15,6 @@ Public Class frmScheduler
     Public Sub SaveSettings()
 
         Dim outfile As Integer
-        Dim intCount As Integer = 0
         outfile = FreeFile()
         Try
             ' Output mode replaces any existing file with the six new lines.
@@ -48,7 +47,7 @@ Public Class frmScheduler
 
         Dim intCount As Integer
         Dim strDataArray(6) As String
-        Dim strPairData(3) As String
+        Dim strPairData() As String
         Dim strData As String
 
 
