@@ -19,15 +19,15 @@ Public Class RemoveQuotesAndCommas
 
         Dim strReturned As String
 
-        BeginningOfStringFound = InStr(myLineToParse, Chr(34))
+        BeginningOfStringFound = InStr(myLineToParse, ControlChars.Quote)
         If BeginningOfStringFound > 0 Then
             Front = Mid(myLineToParse, BeginningOfStringFound + 1)
             MidPart = Left(myLineToParse, BeginningOfStringFound - 1)
-            EndOfStringFound = InStr(Front, Chr(34))
+            EndOfStringFound = InStr(Front, ControlChars.Quote)
             If EndOfStringFound = 0 Then EndOfStringFound = Len(Front) + 1
             Back = ParseThisLine(Mid(Front, EndOfStringFound + 1))
             Front = Left(Front, EndOfStringFound - 1)
-            Front = Replace(Front, Chr(44), " ")
+            Front = Replace(Front, ",", " ")
             strReturned = MidPart & Front & Back
 
         Else

@@ -129,7 +129,7 @@ Partial Public Class SalesOrderCreate
             ' Str puts a leading space before positive numbers, e.g. Str(2) = " 2", while the
             ' first line used CStr and has none. The lines are joined with tabs and split back
             ' apart below.
-            myData = myData & Chr(9) & strData & "," & Str(myCountFile)
+            myData = myData & vbTab & strData & "," & Str(myCountFile)
 
             myCountFile = myCountFile + 1
 
@@ -138,7 +138,7 @@ Partial Public Class SalesOrderCreate
         ' Close the file.
         FileClose(1)
 
-        myCountryArray = Split(myData, Chr(9))
+        myCountryArray = Split(myData, vbTab)
 
     End Sub
 
